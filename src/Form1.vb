@@ -26,12 +26,12 @@ Public Class Form1
         Do While LenInput > 0
             Dim CharTarget As Char = Me.TBInput.Text.Chars(LenInputCount).ToString
             '大文字
-            If Char.IsUpper(CharTarget) = True Then
+            If Char.IsUpper(CharTarget) = True AndAlso CharTarget <= "Z"c Then
                 ' Row index is the letter offset, so 'A' counts in row 0; the 26 rows must exist
                 ' first.
                 Me.DGridViewFreq.Item(1, Asc(CharTarget) - 65).Value += 1
                 '小文字
-            ElseIf Char.IsLower(CharTarget) = True Then
+            ElseIf Char.IsLower(CharTarget) = True AndAlso CharTarget <= "z"c Then
                 Me.DGridViewFreq.Item(1, Asc(CharTarget) - 97).Value += 1
             End If
             LenInputCount += 1
@@ -89,16 +89,16 @@ Public Class Form1
 
             'CharCodeを復号化
             '大文字
-            If Char.IsUpper(CharTarget) = True Then
+            If Char.IsUpper(CharTarget) = True AndAlso CharTarget <= "Z"c Then
                 ' Shift is 1-based: letter offset + 1 + key, so 1 to 51 with keys 0 to 25.
                 ' Example: 'Z' with key 3 gives 25+1+3=29.
                 CharCode = Asc(CharTarget.ToString) - 65 + 1 + CBKey.Text
 
                 '小文字
-            ElseIf Char.IsLower(CharTarget) = True Then
+            ElseIf Char.IsLower(CharTarget) = True AndAlso CharTarget <= "z"c Then
                 CharCode = Asc(CharTarget.ToString) - 97 + 1 + CBKey.Text
             Else
-                ' -1 marks a non-letter, which is dropped from the output rather than copied.
+                ' -1 marks anything but A to Z and a to z, which is dropped from the output rather than copied.
                 CharCode = -1
             End If
             'a～zを逸脱する時,26を減じ循環

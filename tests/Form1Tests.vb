@@ -46,7 +46,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub AnalysisCountsEachLetterAfresh()
-        Find(Of TextBox)("TBInput").Text = "Hello, World XYZ"
+        Find(Of TextBox)("TBInput").Text = "Hello, World XYZ Éé Ｚｚ"
         Press("BAnalysisStart")
         Press("BAnalysisStart")
         Assert.Equal(Expected("D1", "E1", "H1", "L3", "O2", "R1", "W1", "X1", "Y1", "Z1"), Counts())
@@ -54,7 +54,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub TransShiftsLettersByKeyAndDropsTheRest()
-        Find(Of TextBox)("TBInput").Text = "Hello, World XYZ"
+        Find(Of TextBox)("TBInput").Text = "Hello, World XYZ Éé Ｚｚ"
         Find(Of ComboBox)("CBKey").SelectedItem = "3"
         Press("BTransStart")
         Assert.Equal("khoorzruogabc", Find(Of TextBox)("TBOutput").Text)
