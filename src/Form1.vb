@@ -78,7 +78,7 @@ Public Class Form1
 
     '復号化コアルーチン
     '入力:文字列長
-    Public Sub BTransCore(LenInput As Integer)
+    Public Sub TransCore(LenInput As Integer)
         Dim LenInputCount As Integer
         LenInputCount = 0
         Dim CharTarget As Char
@@ -137,7 +137,7 @@ Public Class Form1
         Me.TBOutput.Text = ""
 
         '復号化
-        BTransCore(LenInput)
+        TransCore(LenInput)
 
         Exit Sub
     End Sub
