@@ -24,7 +24,7 @@ Public Class Form1
         LenInputCount = 0
         'DGridViewFreq[1,？] → ？に対応する文字を1つ増やす
         Do While LenInput > 0
-            Dim CharTarget As Char = Me.TBInput.Text.Chars(LenInputCount).ToString
+            Dim CharTarget As Char = Me.TBInput.Text.Chars(LenInputCount)
             '大文字
             If Char.IsUpper(CharTarget) = True AndAlso CharTarget <= "Z"c Then
                 ' Row index is the letter offset, so 'A' counts in row 0; the 26 rows must exist
@@ -85,18 +85,18 @@ Public Class Form1
         Dim CharCode As Integer
         Dim ans As New Text.StringBuilder
         While LenInput > 0
-            CharTarget = Me.TBInput.Text.Chars(LenInputCount).ToString
+            CharTarget = Me.TBInput.Text.Chars(LenInputCount)
 
             'CharCodeを復号化
             '大文字
             If Char.IsUpper(CharTarget) = True AndAlso CharTarget <= "Z"c Then
                 ' Shift is 1-based: letter offset + 1 + key, so 1 to 51 with keys 0 to 25.
                 ' Example: 'Z' with key 3 gives 25+1+3=29.
-                CharCode = Asc(CharTarget.ToString) - 65 + 1 + CBKey.Text
+                CharCode = Asc(CharTarget) - 65 + 1 + CBKey.Text
 
                 '小文字
             ElseIf Char.IsLower(CharTarget) = True AndAlso CharTarget <= "z"c Then
-                CharCode = Asc(CharTarget.ToString) - 97 + 1 + CBKey.Text
+                CharCode = Asc(CharTarget) - 97 + 1 + CBKey.Text
             Else
                 ' -1 marks anything but A to Z and a to z, which is dropped from the output rather than copied.
                 CharCode = -1
